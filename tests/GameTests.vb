@@ -207,7 +207,7 @@ Public Class GameTests
             Threading.Thread.Sleep(100)
         Next
         Assert.NotNull(copy)
-        Process.GetProcessById(copy.Id).Kill()
+        copy.Kill()
     End Sub
 
     ' Under Mono the game runs in a mono process that has suisuihashi.exe among its modules.
