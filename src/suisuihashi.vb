@@ -258,8 +258,8 @@ Public Class suisuihashi
         Call mciSendString("close MySound5", "", 0, 0)
         Dim ad As String
         ad = Application.StartupPath & "\dbgm.mp3"
-        Call mciSendString("open """ & ad & """ alias MySound" & 7, "", 0, 0)
-        Call mciSendString("play MySound" & 7, "", 0, 0)
+        Call mciSendString("open """ & ad & """ alias MySound7", "", 0, 0)
+        Call mciSendString("play MySound7", "", 0, 0)
         ' sc1 was added to Controls before sc2 at the same spot, so it covers sc2. Hiding sc1
         ' shows sc2's image.
         sc1.Visible = False
@@ -299,8 +299,8 @@ Public Class suisuihashi
 
         Dim cmd As String
         cmd = Application.StartupPath & "\jump.mp3"
-        Call mciSendString("open """ & cmd & """ alias MySound" & 6, "", 0, 0)
-        Call mciSendString("play MySound" & 6, "", 0, 0)
+        Call mciSendString("open """ & cmd & """ alias MySound6", "", 0, 0)
+        Call mciSendString("play MySound6", "", 0, 0)
 
         jp1.Enabled = False
         ' jp1 fires after the default 100 ms and shows the jump pose. jp2 lands on the next
@@ -380,8 +380,8 @@ Public Class suisuihashi
     Private Sub must()
         Dim cmd As String
         cmd = Application.StartupPath & "\ebgm.mp3"
-        Call mciSendString("open """ & cmd & """ alias MySound" & 7, "", 0, 0)
-        Call mciSendString("play MySound" & 7, "", 0, 0)
+        Call mciSendString("open """ & cmd & """ alias MySound7", "", 0, 0)
+        Call mciSendString("play MySound7", "", 0, 0)
 
         Call mciSendString("stop MySound1", "", 0, 0)
         Call mciSendString("close MySound1", "", 0, 0)
@@ -488,30 +488,30 @@ Public Class suisuihashi
             Case 0
                 Dim cmd As String
                 cmd = Application.StartupPath & "\bgm1.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound" & 1, "", 0, 0)
+                Call mciSendString("open """ & cmd & """ alias MySound1", "", 0, 0)
                 ' The "repeat" flag loops the track until owari or must closes it.
-                Call mciSendString("play MySound" & 1 & " repeat", "", 0, 0)
+                Call mciSendString("play MySound1 repeat", "", 0, 0)
             Case 1
                 Dim cmd As String
                 cmd = Application.StartupPath & "\bgm2.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound" & 2, "", 0, 0)
-                Call mciSendString("play MySound" & 2 & " repeat", "", 0, 0)
+                Call mciSendString("open """ & cmd & """ alias MySound2", "", 0, 0)
+                Call mciSendString("play MySound2 repeat", "", 0, 0)
             Case 2
                 Dim cmd As String
                 cmd = Application.StartupPath & "\bgm3.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound" & 3, "", 0, 0)
-                Call mciSendString("play MySound" & 3 & " repeat", "", 0, 0)
+                Call mciSendString("open """ & cmd & """ alias MySound3", "", 0, 0)
+                Call mciSendString("play MySound3 repeat", "", 0, 0)
 
             Case 3
                 Dim cmd As String
                 cmd = Application.StartupPath & "\bgm4.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound" & 4, "", 0, 0)
-                Call mciSendString("play MySound" & 4 & " repeat", "", 0, 0)
+                Call mciSendString("open """ & cmd & """ alias MySound4", "", 0, 0)
+                Call mciSendString("play MySound4 repeat", "", 0, 0)
             Case 4
                 Dim cmd As String
                 cmd = Application.StartupPath & "\bgm5.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound" & 5, "", 0, 0)
-                Call mciSendString("play MySound" & 5 & " repeat", "", 0, 0)
+                Call mciSendString("open """ & cmd & """ alias MySound5", "", 0, 0)
+                Call mciSendString("play MySound5 repeat", "", 0, 0)
 
         End Select
 
