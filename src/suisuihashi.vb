@@ -229,9 +229,7 @@ Public Class suisuihashi
     End Sub
 
     Private Sub kie()
-        Dim cmd As String
-        cmd = Application.StartupPath & "\kie.wav"
-        Call mciSendString("open """ & cmd & """ alias MySound0", "", 0, 0)
+        Call mciSendString("open """ & Application.StartupPath & "\kie.wav"" alias MySound0", "", 0, 0)
         Call mciSendString("play MySound0", "", 0, 0)
         kieT.Enabled = True
     End Sub
@@ -256,9 +254,7 @@ Public Class suisuihashi
         Call mciSendString("close MySound4", "", 0, 0)
         Call mciSendString("stop MySound5", "", 0, 0)
         Call mciSendString("close MySound5", "", 0, 0)
-        Dim ad As String
-        ad = Application.StartupPath & "\dbgm.mp3"
-        Call mciSendString("open """ & ad & """ alias MySound7", "", 0, 0)
+        Call mciSendString("open """ & Application.StartupPath & "\dbgm.mp3"" alias MySound7", "", 0, 0)
         Call mciSendString("play MySound7", "", 0, 0)
         ' sc1 was added to Controls before sc2 at the same spot, so it covers sc2. Hiding sc1
         ' shows sc2's image.
@@ -297,9 +293,7 @@ Public Class suisuihashi
         End Select
         '音
 
-        Dim cmd As String
-        cmd = Application.StartupPath & "\jump.mp3"
-        Call mciSendString("open """ & cmd & """ alias MySound6", "", 0, 0)
+        Call mciSendString("open """ & Application.StartupPath & "\jump.mp3"" alias MySound6", "", 0, 0)
         Call mciSendString("play MySound6", "", 0, 0)
 
         jp1.Enabled = False
@@ -378,9 +372,7 @@ Public Class suisuihashi
 
     'エンディングのBGMを再生
     Private Sub must()
-        Dim cmd As String
-        cmd = Application.StartupPath & "\ebgm.mp3"
-        Call mciSendString("open """ & cmd & """ alias MySound7", "", 0, 0)
+        Call mciSendString("open """ & Application.StartupPath & "\ebgm.mp3"" alias MySound7", "", 0, 0)
         Call mciSendString("play MySound7", "", 0, 0)
 
         Call mciSendString("stop MySound1", "", 0, 0)
@@ -486,31 +478,21 @@ Public Class suisuihashi
         ' Next(0, 5) excludes 5, so it picks one of the five tracks, each on its own alias.
         Select Case num.Next(0, 5)
             Case 0
-                Dim cmd As String
-                cmd = Application.StartupPath & "\bgm1.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound1", "", 0, 0)
+                Call mciSendString("open """ & Application.StartupPath & "\bgm1.mp3"" alias MySound1", "", 0, 0)
                 ' The "repeat" flag loops the track until owari or must closes it.
                 Call mciSendString("play MySound1 repeat", "", 0, 0)
             Case 1
-                Dim cmd As String
-                cmd = Application.StartupPath & "\bgm2.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound2", "", 0, 0)
+                Call mciSendString("open """ & Application.StartupPath & "\bgm2.mp3"" alias MySound2", "", 0, 0)
                 Call mciSendString("play MySound2 repeat", "", 0, 0)
             Case 2
-                Dim cmd As String
-                cmd = Application.StartupPath & "\bgm3.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound3", "", 0, 0)
+                Call mciSendString("open """ & Application.StartupPath & "\bgm3.mp3"" alias MySound3", "", 0, 0)
                 Call mciSendString("play MySound3 repeat", "", 0, 0)
 
             Case 3
-                Dim cmd As String
-                cmd = Application.StartupPath & "\bgm4.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound4", "", 0, 0)
+                Call mciSendString("open """ & Application.StartupPath & "\bgm4.mp3"" alias MySound4", "", 0, 0)
                 Call mciSendString("play MySound4 repeat", "", 0, 0)
             Case 4
-                Dim cmd As String
-                cmd = Application.StartupPath & "\bgm5.mp3"
-                Call mciSendString("open """ & cmd & """ alias MySound5", "", 0, 0)
+                Call mciSendString("open """ & Application.StartupPath & "\bgm5.mp3"" alias MySound5", "", 0, 0)
                 Call mciSendString("play MySound5 repeat", "", 0, 0)
 
         End Select
