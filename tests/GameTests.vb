@@ -197,6 +197,9 @@ Public Class GameTests
     Public Sub PlayAgainStartsFreshCopy()
         game.st.PerformClick()
         StopAt(game.waku3.Top + 1)
+        ' As in the README's start command, so that the fresh copy finds its assemblies and stays up.
+        Environment.SetEnvironmentVariable("MONO_PATH", Application.StartupPath)
+        Environment.SetEnvironmentVariable("LD_LIBRARY_PATH", Application.StartupPath)
         Dim before = Process.GetProcesses().Select(Function(p) p.Id).ToList()
         game.re.PerformClick()
         Assert.False(game.Visible)
