@@ -439,7 +439,7 @@ Partial Class suisuihashi
         '
         'kabe1
         '
-        Me.kabe1.Image = Global.suisuihashi.My.Resources.Resources.yjimage1PHP3FLN
+        Me.kabe1.Image = Global.suisuihashi.My.Resources.Resources.kabe
         Me.kabe1.Location = New System.Drawing.Point(-2, 115)
         Me.kabe1.Name = "kabe1"
         Me.kabe1.Size = New System.Drawing.Size(139, 554)
@@ -654,7 +654,7 @@ Partial Class suisuihashi
         '
         'kabe2
         '
-        Me.kabe2.Image = Global.suisuihashi.My.Resources.Resources.yjimage1PHP3FLN
+        Me.kabe2.Image = Global.suisuihashi.My.Resources.Resources.kabe
         Me.kabe2.Location = New System.Drawing.Point(943, 115)
         Me.kabe2.Name = "kabe2"
         Me.kabe2.Size = New System.Drawing.Size(164, 554)

@@ -64,9 +64,9 @@ Namespace My.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property yjimage1PHP3FLN() As System.Drawing.Bitmap
+        Friend ReadOnly Property kabe() As System.Drawing.Bitmap
             Get
-                Return CType(ResourceManager.GetObject("yjimage1PHP3FLN"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("kabe"), System.Drawing.Bitmap)
             End Get
         End Property
 
